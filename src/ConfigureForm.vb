@@ -1,0 +1,127 @@
+Imports Microsoft.VisualBasic.FileIO
+Public Class ConfigureForm
+    Dim NewPath As String
+    Dim AllNewData As String
+    Dim StOrEn As String
+    Dim OldPathData As String
+    Dim NewPathData As String
+    Dim Accessable As String = "No"
+    Dim Ding As String
+    Dim Dong As String
+    Dim Results5 As DialogResult
+    Dim NumericCheck As Boolean
+    Private Sub ConfigureForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        WhereItsGoing.Text = PWord1.sArray(1)
+        HowMany.Text = PWord1.sArray(0)
+        If PWord1.sArray(2) = "Standard" Then StandardPW.Checked = True
+        If PWord1.sArray(2) = "Enhanced" Then EnhancedPW.Checked = True
+
+    End Sub
+
+    Private Sub SelectFolderHere_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectFolderHere.Click
+        Dim FDB As New FolderBrowserDialog
+        FDB.Description = "Select The Drive And Folder You Want To Store Your Passwors In.."
+        ' The dialog result is not checked; cancelling still copies SelectedPath into the box.
+        FDB.ShowDialog(Me)
+        NewPath = FDB.SelectedPath
+        WhereItsGoing.Text = NewPath
+    End Sub
+
+    Private Sub SaveItAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveItAll.Click
+        ' An empty length box gets the length message, not the empty-box message.
+        If HowMany.Text = "" Then GoTo ONE
+
+        NumericCheck = IsNumeric(HowMany.Text)
+        If NumericCheck = False Then
+            MessageBox.Show("Only NUMBERS from 8 to 127 can be used in the Number of Characters box! NO TEXT ALLOWED!", "No Text Allowed!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        End If
+        If NumericCheck = False Then HowMany.Text = ""
+        If NumericCheck = False Then Exit Sub
+
+        ' These are form-level fields, so they are reset on every click rather than keeping the
+        ' previous attempt's answer.
+        Accessable = "No"
+        Results5 = Windows.Forms.DialogResult.None
+        If My.Computer.FileSystem.FileExists(PWord1.sArray(1) & "/PWordData.txt") Then
+            Accessable = "Yes"
+        End If
+
+        If Accessable = "No" Then
+            Results5 = MessageBox.Show("Your Password File is not accessable. It may be on an external drive, or does not exist." & Chr(13) & Chr(10) &
+            "You can either cancle this operation to make this file available, or OK continue on without moving your old Password File to the new location. If you hit OK, then your old passwords will still be in the location that was not available this time.", "PWordData.txt Not Found!",
+            MessageBoxButtons.OKCancel, MessageBoxIcon.Warning)
+        End If
+        If Results5 = Windows.Forms.DialogResult.Cancel Then
+            Exit Sub
+        End If
+
+        OldPathData = PWord1.sArray(1) & "\PWordData.txt"
+        NewPathData = WhereItsGoing.Text & "\PWordData.txt"
+        Ding = PWord1.sArray(1) & "\"
+        Dong = WhereItsGoing.Text & "\"
+
+        If HowMany.Text = "" Then GoTo THREE
+        If WhereItsGoing.Text = "" Then GoTo THREE
+
+        ' If neither option is checked, StOrEn keeps whatever it held before.
+        If StandardPW.Checked = True Then StOrEn = "Standard"
+        If EnhancedPW.Checked = True Then StOrEn = "Enhanced"
+
+        ' The text is converted to a number for both comparisons; anything outside 8 to 127 falls
+        ' through to the length message at ONE.
+        If HowMany.Text >= 8 And HowMany.Text <= 127 Then GoTo DESKTOP
+
+ONE:
+        MessageBox.Show("Password Length Needs To Be Between" & Chr(13) & Chr(10) &
+        "8 and 127. Any other numbers will not work.", "Wrong Numbers!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        Exit Sub
+DESKTOP:
+        PWord1.nPathInfo = WhereItsGoing.Text
+        ' The line order length, folder, type matches sArray indexes 0, 1 and 2 read in Load.
+        AllNewData = HowMany.Text & Chr(13) & Chr(10) & WhereItsGoing.Text & Chr(13) & Chr(10) & StOrEn
+        ' WriteAllText below uses a relative file name, so the current directory must be set
+        ' first.
+        My.Computer.FileSystem.CurrentDirectory = PWord1.PathInfo
+        My.Computer.FileSystem.WriteAllText("PWData.ini", AllNewData, False)
+        PWord1.NumLength.Text = HowMany.Text
+        PWord1.ToolStripStatusLabel1.Text = PWord1.PassLoca & WhereItsGoing.Text
+        GoTo TWO
+
+THREE:
+        MessageBox.Show("You Cannot Leave ANY Box Empty" & Chr(13) & Chr(10) &
+        "When You Save This Data!", "Totally Wrong", MessageBoxButtons.OK, MessageBoxIcon.Hand)
+        Exit Sub
+TWO:
+        ' Results5 is OK only when the old file was missing and the user chose to go on, so files
+        ' are moved only when the old file was found.
+        If Not Results5 = Windows.Forms.DialogResult.OK Then
+            ' Same folder as before: nothing to move, go straight to updating the settings.
+            If WhereItsGoing.Text = PWord1.sArray(1) Then GoTo FOUR
+            For Each File As String In My.Computer.FileSystem.GetFiles _
+             (Ding, FileIO.SearchOption.SearchTopLevelOnly, "PWordData*.txt")
+                'moves all PWordData*.txt files
+                Dim FileNameOnly As New System.IO.FileInfo(File)
+                My.Computer.FileSystem.MoveFile(File, Dong & FileNameOnly.Name)
+            Next
+        End If
+FOUR:
+        PWord1.sArray(0) = HowMany.Text
+        PWord1.sArray(1) = WhereItsGoing.Text
+        PWord1.sArray(2) = StOrEn
+
+        If StOrEn = "Standard" Then
+            PWord1.Standard.Checked = True
+        End If
+        If StOrEn = "Enhanced" Then
+            PWord1.Enhanced.Checked = True
+        End If
+        If Not Results5 = Windows.Forms.DialogResult.OK Then GoTo FIVE
+        MessageBox.Show("You made the choice not move your old Password File to the new folder. All of your old Passwords will not be available when you open the file in the new Folder. They will still be availabel in your old location found Here: " & Chr(13) & Chr(10) & OldPathData, "FYI", MessageBoxButtons.OK, MessageBoxIcon.Information)
+FIVE:
+        Me.Close()
+    End Sub
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+End Class
