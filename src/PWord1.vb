@@ -96,11 +96,8 @@ Public Class PWord1
 
         NumLength.Text = sArray(0)
 
-        'Fill PassLoca with Data already held in PWData.ini
-        PassLoca += sArray(1)
-
         'Fill in StatusLabel with Data already held in PWData.ini
-        ToolStripStatusLabel1.Text = PassLoca
+        ToolStripStatusLabel1.Text = PassLoca & sArray(1)
 
         If sArray(2) = "Standard" Then
             Standard.Checked = True
