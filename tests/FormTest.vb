@@ -5,7 +5,7 @@ Public MustInherit Class FormTest
     Protected ReadOnly Main As PWord1
     Private ReadOnly Captions As New List(Of String)
     Private ReadOnly Answers As New Queue(Of DialogResult)
-    Private WithEvents Ticker As New Timer With {.Interval = 100}
+    Private WithEvents Ticker As New Timer With {.Interval = 20}
 
     Protected Sub New()
         Environment.SetEnvironmentVariable("XDG_DATA_HOME", NewFolder())

@@ -39,10 +39,12 @@ Public Class PWord1Tests
     <Fact>
     Sub GenerateEnhancedHoldsASpecialCharacter()
         Main.Enhanced.Checked = True
-        Main.Generate.PerformClick()
-        Assert.Matches("^[A-Za-z0-9!@#$%()<>?]{14}$", Main.FinalPassword.Text)
-        Assert.Matches("[!@#$%()<>?]", Main.FinalPassword.Text)
-        Assert.Equal("86.4", Main.EntropyBits.Text)
+        Main.NumLength.Text = "8"
+        For attempt = 1 To 20
+            Messages(AddressOf Main.Generate.PerformClick)
+            Assert.Matches("^(?=.*[!@#$%()<>?])[A-Za-z0-9!@#$%()<>?]{8}$", Main.FinalPassword.Text)
+        Next
+        Assert.Equal("49.4", Main.EntropyBits.Text)
     End Sub
 
     <Fact>
