@@ -15,6 +15,7 @@ Public Class PWord1Tests
         Main.AboutToolStripMenuItem.PerformClick()
         Dim about = MyProject.Forms.AboutHexPassGen
         Assert.True(about.Visible)
+        Assert.Equal("Hex Password Generator", about.TitleLabel.Text)
         Assert.Equal("Version " & GetType(PWord1).Assembly.GetName().Version.ToString, about.VersionLabel.Text)
         about.OKButton.PerformClick()
         Assert.True(about.IsDisposed)
