@@ -15,7 +15,7 @@ Public MustInherit Class FormTest
     End Sub
 
     Protected Shared Function NewFolder() As String
-        Return IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
+        Return Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
     End Function
 
     'Runs the action, answering its message boxes in turn (OK once the answers run out), and
