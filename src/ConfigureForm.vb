@@ -22,8 +22,7 @@ Public Class ConfigureForm
     Private Sub SelectFolderHere_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectFolderHere.Click
         Dim FDB As New FolderBrowserDialog
         FDB.Description = "Select The Drive And Folder You Want To Store Your Passwors In.."
-        ' The dialog result is not checked; cancelling still copies SelectedPath into the box.
-        FDB.ShowDialog(Me)
+        If Not FDB.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then Exit Sub
         NewPath = FDB.SelectedPath
         WhereItsGoing.Text = NewPath
     End Sub
@@ -102,7 +101,15 @@ TWO:
              (Ding, FileIO.SearchOption.SearchTopLevelOnly, "PWordData*.txt")
                 'moves all PWordData*.txt files
                 Dim FileNameOnly As New System.IO.FileInfo(File)
-                My.Computer.FileSystem.MoveFile(File, Dong & FileNameOnly.Name)
+                If My.Computer.FileSystem.FileExists(Dong & FileNameOnly.Name) Then
+                    ' The new folder has this file already: its passwords are kept and the old ones
+                    ' added after them. The old file goes first, so a folder named two ways keeps it.
+                    Dim OldPasswords As String = My.Computer.FileSystem.ReadAllText(File)
+                    My.Computer.FileSystem.DeleteFile(File)
+                    My.Computer.FileSystem.WriteAllText(Dong & FileNameOnly.Name, OldPasswords, True)
+                Else
+                    My.Computer.FileSystem.MoveFile(File, Dong & FileNameOnly.Name)
+                End If
             Next
         End If
 FOUR:

@@ -19,11 +19,13 @@ Public Class ConfigureFormTests
     <Fact>
     Sub SaveRewritesSettingsMovesPasswordFilesAndUpdatesMainForm()
         File.WriteAllText(Path.Combine(OldFolder, "PWordData2.txt"), "older")
+        File.WriteAllText(Path.Combine(NewFolder, "PWordData.txt"), "new")
         Settings.HowMany.Text = "20"
         Settings.EnhancedPW.Checked = True
         Assert.Empty(Messages(AddressOf Settings.SaveItAll.PerformClick))
         Assert.Equal({"20", NewFolder, "Enhanced"}, Ini())
         Assert.Equal({"PWordData.txt", "PWordData2.txt"}, Directory.GetFiles(NewFolder).Select(AddressOf Path.GetFileName).OrderBy(Function(name) name))
+        Assert.Equal("newold", File.ReadAllText(Path.Combine(NewFolder, "PWordData.txt")))
         Assert.Empty(Directory.GetFiles(OldFolder, "PWordData*.txt"))
         Assert.Equal("20", Main.NumLength.Text)
         Assert.True(Main.Enhanced.Checked)
