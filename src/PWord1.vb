@@ -4,8 +4,8 @@ Public Class PWord1
     Dim CharsList = "A,B,C,D,E,F,G,H,I,J,K,L,M,N,O,P,Q,R,S,T,U,V,W,X,Y,Z,0,1,2,3,4,5,6,7,8,9,a,b,c,d,e,f,g,h,i,j,k,l,m,n,o,p,q,r,s,t,u,v,w,x,y,z"
     Dim ExtendedCharList = "A,B,C,D,E,F,G,H,I,J,K,L,M,N,O,P,Q,R,S,T,U,V,W,X,Y,Z,!,@,#,$,%,(,),<,>,?,0,1,2,3,4,5,6,7,8,9,a,b,c,d,e,f,g,h,i,j,k,l,m,n,o,p,q,r,s,t,u,v,w,x,y,z"
     Dim PasswordFinal As String = ""
-    Dim Numbers As Integer = 0
-    Dim couldbe As Integer
+    Dim CharIndex As Integer = 0
+    Dim SpecialCharsFound As Integer
     Dim Line1, Line2, Line3 As String
     Public PassLoca As String
     Dim AllData As String
@@ -151,7 +151,7 @@ Public Class PWord1
 
             'An empty Password Length Box is reported below
             If NumLength.Text = "" Then
-                GoTo JackIsBacker
+                GoTo GenerateEnhanced
             End If
 
 
@@ -162,15 +162,15 @@ Public Class PWord1
                 'This tells the program to SPLIT the string CharsList with commas to UsableChars array
                 UsableChars = Split(CharsList, ",")
                 PasswordFinal = ""
-                Numbers = 0
+                CharIndex = 0
 
                 'This code generates VB Random Password of length #
                 If NumLength.Text >= 8 And NumLength.Text <= 127 Then
                     Dim PWL As Integer = CInt(NumLength.Text)
                     For position = 1 To PWL
                         'Pick one of the 62 usable characters
-                        Numbers = NextIndex(62)
-                        PasswordFinal = PasswordFinal & UsableChars(Numbers)
+                        CharIndex = NextIndex(62)
+                        PasswordFinal = PasswordFinal & UsableChars(CharIndex)
                     Next
                     'Display 'FinalPassword' Box with PasswordFinal text
                     FinalPassword.Text = PasswordFinal
@@ -179,7 +179,7 @@ Public Class PWord1
                 End If
             Else
                 'This code is for the EXTENDED Character list PLUS Standard Chars
-JackIsBacker:
+GenerateEnhanced:
                 If NumLength.Text = "" Then
                     MessageBox.Show("You Cannot Leave The Password Length Box Empty!", "Totally Wrong!", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Else
@@ -187,24 +187,24 @@ JackIsBacker:
                     'This tells the program to SPLIT the string ExtendedCharList with commas to UsableChars array
                     UsableChars = Split(ExtendedCharList, ",")
                     PasswordFinal = ""
-                    Numbers = 0
+                    CharIndex = 0
 
                     'This code generates VB Random Password of length #
                     If NumLength.Text >= 8 And NumLength.Text <= 127 Then
                         Dim PWL As Integer = CInt(NumLength.Text)
                         For position = 1 To PWL
                             'Pick one of the 72 usable characters
-                            Numbers = NextIndex(72)
-                            PasswordFinal = PasswordFinal & UsableChars(Numbers)
+                            CharIndex = NextIndex(72)
+                            PasswordFinal = PasswordFinal & UsableChars(CharIndex)
                         Next
                         'Display 'FinalPassword' Box with PasswordFinal text
                         FinalPassword.Text = PasswordFinal
 
                         'Generate again if no special character was used
-                        couldbe = InStr(1, PasswordFinal, "!") + InStr(1, PasswordFinal, "@") + InStr(1, PasswordFinal, "#") + InStr(1, PasswordFinal, "$") + InStr(1, PasswordFinal, "%") + InStr(1, PasswordFinal, "(") + InStr(1, PasswordFinal, ")") + InStr(1, PasswordFinal, "<") + InStr(1, PasswordFinal, ">") + InStr(1, PasswordFinal, "?")
+                        SpecialCharsFound = InStr(1, PasswordFinal, "!") + InStr(1, PasswordFinal, "@") + InStr(1, PasswordFinal, "#") + InStr(1, PasswordFinal, "$") + InStr(1, PasswordFinal, "%") + InStr(1, PasswordFinal, "(") + InStr(1, PasswordFinal, ")") + InStr(1, PasswordFinal, "<") + InStr(1, PasswordFinal, ">") + InStr(1, PasswordFinal, "?")
 
-                        If couldbe = 0 Then
-                            GoTo JackIsBacker
+                        If SpecialCharsFound = 0 Then
+                            GoTo GenerateEnhanced
                         End If
 
                     Else
