@@ -222,9 +222,9 @@ GenerateEnhanced:
             'Small Code to find the Entropy of new Passwords
             'N is the number of usable characters
             If Standard.Checked = True Then
-                N = "62"
+                N = 62
             Else
-                N = "72"
+                N = 72
             End If
             L = NumLength.Text
             'Entropy = L * log(N) / log(2)
@@ -352,7 +352,6 @@ GenerateEnhanced:
     'Start Open Password File
     Private Sub OpenToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles OpenToolStripMenuItem.Click
         Dim fd As OpenFileDialog = New OpenFileDialog()
-        Dim strFileName As String
 
         fd.Title = "Open Password File"
         fd.InitialDirectory = sArray(1)
@@ -361,8 +360,7 @@ GenerateEnhanced:
         fd.RestoreDirectory = True
 
         If fd.ShowDialog() = DialogResult.OK Then
-            strFileName = fd.FileName
-            System.Diagnostics.Process.Start(strFileName)
+            System.Diagnostics.Process.Start(fd.FileName)
         End If
     End Sub
     Private Sub PWord1_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
@@ -394,8 +392,7 @@ GenerateEnhanced:
     End Sub
     Private Sub HelpToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles HelpToolStripMenuItem.Click
         'Set the current directory to the program folder
-        Dim CurFolder As String = Application.StartupPath
-        My.Computer.FileSystem.CurrentDirectory = CurFolder
+        My.Computer.FileSystem.CurrentDirectory = Application.StartupPath
     End Sub
     Private Sub AboutToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AboutToolStripMenuItem.Click
         AboutHexPassGen.Show()
