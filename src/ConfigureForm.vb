@@ -6,9 +6,9 @@ Public Class ConfigureForm
     Dim OldPathData As String
     Dim NewPathData As String
     Dim Accessable As String = "No"
-    Dim Ding As String
-    Dim Dong As String
-    Dim Results5 As DialogResult
+    Dim OldFolder As String
+    Dim NewFolder As String
+    Dim NotFoundAnswer As DialogResult
     Dim NumericCheck As Boolean
     Private Sub ConfigureForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -29,7 +29,7 @@ Public Class ConfigureForm
 
     Private Sub SaveItAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveItAll.Click
         ' An empty length box gets the length message, not the empty-box message.
-        If HowMany.Text = "" Then GoTo ONE
+        If HowMany.Text = "" Then GoTo WrongLength
 
         NumericCheck = IsNumeric(HowMany.Text)
         If NumericCheck = False Then
@@ -41,41 +41,41 @@ Public Class ConfigureForm
         ' These are form-level fields, so they are reset on every click rather than keeping the
         ' previous attempt's answer.
         Accessable = "No"
-        Results5 = Windows.Forms.DialogResult.None
+        NotFoundAnswer = Windows.Forms.DialogResult.None
         If My.Computer.FileSystem.FileExists(PWord1.sArray(1) & "/PWordData.txt") Then
             Accessable = "Yes"
         End If
 
         If Accessable = "No" Then
-            Results5 = MessageBox.Show("Your Password File is not accessable. It may be on an external drive, or does not exist." & Chr(13) & Chr(10) &
+            NotFoundAnswer = MessageBox.Show("Your Password File is not accessable. It may be on an external drive, or does not exist." & Chr(13) & Chr(10) &
             "You can either cancle this operation to make this file available, or OK continue on without moving your old Password File to the new location. If you hit OK, then your old passwords will still be in the location that was not available this time.", "PWordData.txt Not Found!",
             MessageBoxButtons.OKCancel, MessageBoxIcon.Warning)
         End If
-        If Results5 = Windows.Forms.DialogResult.Cancel Then
+        If NotFoundAnswer = Windows.Forms.DialogResult.Cancel Then
             Exit Sub
         End If
 
         OldPathData = PWord1.sArray(1) & "\PWordData.txt"
         NewPathData = WhereItsGoing.Text & "\PWordData.txt"
-        Ding = PWord1.sArray(1) & "\"
-        Dong = WhereItsGoing.Text & "\"
+        OldFolder = PWord1.sArray(1) & "\"
+        NewFolder = WhereItsGoing.Text & "\"
 
-        If HowMany.Text = "" Then GoTo THREE
-        If WhereItsGoing.Text = "" Then GoTo THREE
+        If HowMany.Text = "" Then GoTo EmptyBox
+        If WhereItsGoing.Text = "" Then GoTo EmptyBox
 
         ' If neither option is checked, StOrEn keeps whatever it held before.
         If StandardPW.Checked = True Then StOrEn = "Standard"
         If EnhancedPW.Checked = True Then StOrEn = "Enhanced"
 
         ' The text is converted to a number for both comparisons; anything outside 8 to 127 falls
-        ' through to the length message at ONE.
-        If HowMany.Text >= 8 And HowMany.Text <= 127 Then GoTo DESKTOP
+        ' through to the length message at WrongLength.
+        If HowMany.Text >= 8 And HowMany.Text <= 127 Then GoTo SaveSettings
 
-ONE:
+WrongLength:
         MessageBox.Show("Password Length Needs To Be Between" & Chr(13) & Chr(10) &
         "8 and 127. Any other numbers will not work.", "Wrong Numbers!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Exit Sub
-DESKTOP:
+SaveSettings:
         PWord1.nPathInfo = WhereItsGoing.Text
         ' The line order length, folder, type matches sArray indexes 0, 1 and 2 read in Load.
         AllNewData = HowMany.Text & Chr(13) & Chr(10) & WhereItsGoing.Text & Chr(13) & Chr(10) & StOrEn
@@ -85,34 +85,34 @@ DESKTOP:
         My.Computer.FileSystem.WriteAllText("PWData.ini", AllNewData, False)
         PWord1.NumLength.Text = HowMany.Text
         PWord1.ToolStripStatusLabel1.Text = PWord1.PassLoca & WhereItsGoing.Text
-        GoTo TWO
+        GoTo MoveFiles
 
-THREE:
+EmptyBox:
         MessageBox.Show("You Cannot Leave ANY Box Empty" & Chr(13) & Chr(10) &
         "When You Save This Data!", "Totally Wrong", MessageBoxButtons.OK, MessageBoxIcon.Hand)
         Exit Sub
-TWO:
-        ' Results5 is OK only when the old file was missing and the user chose to go on, so files
+MoveFiles:
+        ' NotFoundAnswer is OK only when the old file was missing and the user chose to go on, so files
         ' are moved only when the old file was found.
-        If Not Results5 = Windows.Forms.DialogResult.OK Then
+        If Not NotFoundAnswer = Windows.Forms.DialogResult.OK Then
             ' Same folder as before: nothing to move, go straight to updating the settings.
-            If WhereItsGoing.Text = PWord1.sArray(1) Then GoTo FOUR
+            If WhereItsGoing.Text = PWord1.sArray(1) Then GoTo UpdateMainForm
             For Each File As String In My.Computer.FileSystem.GetFiles _
-             (Ding, FileIO.SearchOption.SearchTopLevelOnly, "PWordData*.txt")
+             (OldFolder, FileIO.SearchOption.SearchTopLevelOnly, "PWordData*.txt")
                 'moves all PWordData*.txt files
                 Dim FileNameOnly As New System.IO.FileInfo(File)
-                If My.Computer.FileSystem.FileExists(Dong & FileNameOnly.Name) Then
+                If My.Computer.FileSystem.FileExists(NewFolder & FileNameOnly.Name) Then
                     ' The new folder has this file already: its passwords are kept and the old ones
                     ' added after them. The old file goes first, so a folder named two ways keeps it.
                     Dim OldPasswords As String = My.Computer.FileSystem.ReadAllText(File)
                     My.Computer.FileSystem.DeleteFile(File)
-                    My.Computer.FileSystem.WriteAllText(Dong & FileNameOnly.Name, OldPasswords, True)
+                    My.Computer.FileSystem.WriteAllText(NewFolder & FileNameOnly.Name, OldPasswords, True)
                 Else
-                    My.Computer.FileSystem.MoveFile(File, Dong & FileNameOnly.Name)
+                    My.Computer.FileSystem.MoveFile(File, NewFolder & FileNameOnly.Name)
                 End If
             Next
         End If
-FOUR:
+UpdateMainForm:
         PWord1.sArray(0) = HowMany.Text
         PWord1.sArray(1) = WhereItsGoing.Text
         PWord1.sArray(2) = StOrEn
@@ -123,9 +123,9 @@ FOUR:
         If StOrEn = "Enhanced" Then
             PWord1.Enhanced.Checked = True
         End If
-        If Not Results5 = Windows.Forms.DialogResult.OK Then GoTo FIVE
+        If Not NotFoundAnswer = Windows.Forms.DialogResult.OK Then GoTo CloseForm
         MessageBox.Show("You made the choice not move your old Password File to the new folder. All of your old Passwords will not be available when you open the file in the new Folder. They will still be availabel in your old location found Here: " & Chr(13) & Chr(10) & OldPathData, "FYI", MessageBoxButtons.OK, MessageBoxIcon.Information)
-FIVE:
+CloseForm:
         Me.Close()
     End Sub
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
