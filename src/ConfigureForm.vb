@@ -47,7 +47,7 @@ Public Class ConfigureForm
         End If
 
         If Accessable = "No" Then
-            NotFoundAnswer = MessageBox.Show("Your Password File is not accessable. It may be on an external drive, or does not exist." & Chr(13) & Chr(10) &
+            NotFoundAnswer = MessageBox.Show("Your Password File is not accessable. It may be on an external drive, or does not exist." & vbNewLine &
             "You can either cancle this operation to make this file available, or OK continue on without moving your old Password File to the new location. If you hit OK, then your old passwords will still be in the location that was not available this time.", "PWordData.txt Not Found!",
             MessageBoxButtons.OKCancel, MessageBoxIcon.Warning)
         End If
@@ -72,13 +72,13 @@ Public Class ConfigureForm
         If HowMany.Text >= 8 And HowMany.Text <= 127 Then GoTo SaveSettings
 
 WrongLength:
-        MessageBox.Show("Password Length Needs To Be Between" & Chr(13) & Chr(10) &
+        MessageBox.Show("Password Length Needs To Be Between" & vbNewLine &
         "8 and 127. Any other numbers will not work.", "Wrong Numbers!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Exit Sub
 SaveSettings:
         PWord1.nPathInfo = WhereItsGoing.Text
         ' The line order length, folder, type matches sArray indexes 0, 1 and 2 read in Load.
-        AllNewData = HowMany.Text & Chr(13) & Chr(10) & WhereItsGoing.Text & Chr(13) & Chr(10) & StOrEn
+        AllNewData = HowMany.Text & vbNewLine & WhereItsGoing.Text & vbNewLine & StOrEn
         ' WriteAllText below uses a relative file name, so the current directory must be set
         ' first.
         My.Computer.FileSystem.CurrentDirectory = PWord1.PathInfo
@@ -88,7 +88,7 @@ SaveSettings:
         GoTo MoveFiles
 
 EmptyBox:
-        MessageBox.Show("You Cannot Leave ANY Box Empty" & Chr(13) & Chr(10) &
+        MessageBox.Show("You Cannot Leave ANY Box Empty" & vbNewLine &
         "When You Save This Data!", "Totally Wrong", MessageBoxButtons.OK, MessageBoxIcon.Hand)
         Exit Sub
 MoveFiles:
@@ -124,7 +124,7 @@ UpdateMainForm:
             PWord1.Enhanced.Checked = True
         End If
         If Not NotFoundAnswer = Windows.Forms.DialogResult.OK Then GoTo CloseForm
-        MessageBox.Show("You made the choice not move your old Password File to the new folder. All of your old Passwords will not be available when you open the file in the new Folder. They will still be availabel in your old location found Here: " & Chr(13) & Chr(10) & OldPathData, "FYI", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        MessageBox.Show("You made the choice not move your old Password File to the new folder. All of your old Passwords will not be available when you open the file in the new Folder. They will still be availabel in your old location found Here: " & vbNewLine & OldPathData, "FYI", MessageBoxButtons.OK, MessageBoxIcon.Information)
 CloseForm:
         Me.Close()
     End Sub
