@@ -59,9 +59,8 @@ Public Class PWord1
             Line3 = "Standard"
             AllData = Line1 + vbNewLine + Line2 + vbNewLine + Line3
 
-            Dim NewFile As String = "PWData.ini"
             My.Computer.FileSystem.CurrentDirectory = PathInfo
-            My.Computer.FileSystem.WriteAllText(NewFile, AllData, True)
+            My.Computer.FileSystem.WriteAllText("PWData.ini", AllData, True)
         End If
 
         'Read Data, then fill the rest of the program with Data given
@@ -293,9 +292,8 @@ GenerateEnhanced:
 
             If My.Computer.FileSystem.DirectoryExists(nPathInfo) = True Then
                 AllData = "Password Generated on " & Now & vbNewLine & "FOR: " & PasswordName.Text & vbNewLine & "Entropy = " & EntropyBits.Text & " bits" & vbNewLine & FinalPassword.Text & vbNewLine & vbNewLine
-                Dim NewFile As String = "PWordData.txt"
                 My.Computer.FileSystem.CurrentDirectory = nPathInfo
-                My.Computer.FileSystem.WriteAllText(NewFile, AllData, True)
+                My.Computer.FileSystem.WriteAllText("PWordData.txt", AllData, True)
                 IsItSaved.Text = "Yes"
             Else
                 MessageBox.Show("The Directory you set is not available. Please make sure" + vbNewLine + "if this is Removable Media, that media is available.", "Directory Not Found", MessageBoxButtons.OK, MessageBoxIcon.Error)
